@@ -66,7 +66,7 @@ Public Class suggest
                 ' GetExternalIp runs here, so its web request finishes before the mail is sent.
                 Mail.Body = " Customers Email: " & TBEmail.Text & vbCrLf & " Customers Name: " & TBName.Text & vbCrLf & " Customers HWID Address: " & serialnumber & vbCrLf & " Customers IP Address: " & IP & vbCrLf & " Customers Ex IP Address: " & GetExternalIp() & vbCrLf & " Customers Message: " & TBMessage.Text
                 Dim smtp As SmtpClient
-                smtp = New System.Net.Mail.SmtpClient("smtp.gmail.com")
+                smtp = New System.Net.Mail.SmtpClient(My.Settings.SmtpHost)
                 smtp.EnableSsl = True
                 smtp.Credentials = New System.Net.NetworkCredential("feedback@mail.example", "YOUR_SMTP_PASSWORD")
                 smtp.Port = "25"

@@ -63,6 +63,18 @@ Namespace My
                 Me("ListBoxSettings") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("smtp.gmail.com")>  _
+        Public Property SmtpHost() As String
+            Get
+                Return CType(Me("SmtpHost"),String)
+            End Get
+            Set
+                Me("SmtpHost") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
