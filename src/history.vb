@@ -16,7 +16,7 @@ Public Class history
             LBHistory.Items.Remove(LBHistory.SelectedItem) ' remove the selected item
 
             Try
-                Dim path As String = "ftp://mbc.publisher.example/upload/" & TBURL.Text ' the file to delete on the server
+                Dim path As String = My.Settings.FtpUploadUrl & TBURL.Text ' the file to delete on the server
                 Dim reqFTP As FtpWebRequest
 
                 reqFTP = DirectCast(WebRequest.Create(path), FtpWebRequest)

@@ -75,6 +75,18 @@ Namespace My
                 Me("SmtpHost") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("ftp://mbc.publisher.example/upload/")>  _
+        Public Property FtpUploadUrl() As String
+            Get
+                Return CType(Me("FtpUploadUrl"),String)
+            End Get
+            Set
+                Me("FtpUploadUrl") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
