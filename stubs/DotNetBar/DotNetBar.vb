@@ -75,7 +75,7 @@ Namespace Global.DevComponents.DotNetBar
         Public Property ShowTooltipImmediately As Boolean
 
         Public Sub SetSuperTooltip(control As Control, info As SuperTooltipInfo)
-            SetToolTip(control, If(info Is Nothing, Nothing, info.BodyText))
+            SetToolTip(control, info.BodyText)
         End Sub
     End Class
 
