@@ -13,23 +13,24 @@ Public Class history
             MsgBox("Select A image to remove from the server")
 
         Else
-            LBHistory.Items.Remove(LBHistory.SelectedItem) ' remove the selected item
-
             Try
                 Dim path As String = My.Settings.FtpUploadUrl & TBURL.Text ' the file to delete on the server
                 Dim reqFTP As FtpWebRequest
 
                 reqFTP = DirectCast(WebRequest.Create(path), FtpWebRequest)
                 reqFTP.Method = WebRequestMethods.Ftp.DeleteFile
-                reqFTP.Credentials = New NetworkCredential("FTP_USER", "FTP_PASSWORD") ' login details
+                reqFTP.Credentials = New NetworkCredential(My.Settings.FtpUser, My.Settings.FtpPassword) ' login details
                 ' GetResponse sends the delete; any failure is thrown and lands in the Catch
                 ' below.
                 Dim response As FtpWebResponse = DirectCast(reqFTP.GetResponse, FtpWebResponse) ' gets an FTP response
+                response.Close()
+                LBHistory.Items.Remove(LBHistory.SelectedItem) ' remove the selected item
+                LBHistory.Items.Remove(LBHistory.SelectedItem) ' delete the selected item
                 MsgBox("Your Image was deleted")
             Catch ex As Exception
                 MsgBox("Error Please try again later or contact us")
             End Try
-            LBHistory.Items.Remove(LBHistory.SelectedItem) ' delete the selected item
+            My.Settings.ListBoxSettings = String.Join("", LBHistory.Items.Cast(Of String)()) ' keep the list for the next time
             My.Settings.Save() ' save the settings
             LBHistory.Refresh() ' redraw the listbox
             TBURL.Clear() ' delete from textbox

@@ -47,20 +47,20 @@ Public Class suggest
             ' disabled, so the same feedback cannot go out twice.
             ButtSend.Enabled = False
             ButtonX1.Enabled = False
-            Dim serialnumber As String = String.Empty
-            Dim mc As New System.Management.ManagementClass("win32_processor")
-            Dim moc As System.Management.ManagementObjectCollection = mc.GetInstances()
-            ' Only the first processor's ID is kept.
-            For Each mo As System.Management.ManagementObject In moc
-                If serialnumber = "" Then
-                    serialnumber = mo.Properties("processorID").Value.ToString()
-                    Exit For
-                End If
-            Next
-
             Try
+                Dim serialnumber As String = String.Empty
+                Dim mc As New System.Management.ManagementClass("win32_processor")
+                Dim moc As System.Management.ManagementObjectCollection = mc.GetInstances()
+                ' Only the first processor's ID is kept.
+                For Each mo As System.Management.ManagementObject In moc
+                    If serialnumber = "" Then
+                        serialnumber = mo.Properties("processorID").Value?.ToString()
+                        Exit For
+                    End If
+                Next
 
                 Mail.Subject = TBSubject.Text
+                Mail.To.Clear()
                 Mail.To.Add("feedback@mail.example")
                 Mail.From = New MailAddress("feedback@mail.example")
                 ' GetExternalIp runs here, so its web request finishes before the mail is sent.
@@ -68,9 +68,10 @@ Public Class suggest
                 Dim smtp As SmtpClient
                 smtp = New System.Net.Mail.SmtpClient(My.Settings.SmtpHost)
                 smtp.EnableSsl = True
-                smtp.Credentials = New System.Net.NetworkCredential("feedback@mail.example", "YOUR_SMTP_PASSWORD")
+                smtp.Credentials = New System.Net.NetworkCredential("feedback@mail.example", My.Settings.SmtpPassword)
                 smtp.Port = "25"
                 smtp.Send(Mail)
+                smtp.Dispose()
                 ButtonX1.Enabled = True
                 LabelSent.Visible = True
                 Labelpleasewait.Visible = False

@@ -30,6 +30,7 @@ Public Class HistoryTests
         Assert.AreEqual("Your Image was deleted", CloseMessageBox(AddressOf history.ButtDelete.PerformClick))
         Assert.AreEqual(0, history.LBHistory.Items.Count)
         Assert.IsFalse(File.Exists(image))
+        Assert.AreEqual("", AppMy.Settings.ListBoxSettings) ' what history lists when it opens again
     End Sub
 
     <Test>

@@ -87,6 +87,33 @@ Namespace My
                 Me("FtpUploadUrl") = value
             End Set
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_SMTP_PASSWORD")>  _
+        Public ReadOnly Property SmtpPassword() As String
+            Get
+                Return CType(Me("SmtpPassword"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("FTP_USER")>  _
+        Public ReadOnly Property FtpUser() As String
+            Get
+                Return CType(Me("FtpUser"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("FTP_PASSWORD")>  _
+        Public ReadOnly Property FtpPassword() As String
+            Get
+                Return CType(Me("FtpPassword"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
